@@ -1,0 +1,3 @@
+Class Form2
+
+End Class
