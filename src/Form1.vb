@@ -85,6 +85,10 @@ Class Form1
         index.Close()
     End Sub
 
+    Private Sub ExitSoftwareToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitSoftwareToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
     Private Sub HTMLCodingToolToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HTMLCodingToolToolStripMenuItem.Click
         Form2.Show()
     End Sub

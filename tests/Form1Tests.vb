@@ -95,6 +95,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ExitSoftwareClosesTheMainWindow()
+        Dim form As New Form1()
+        form.Show()
+        form.ExitSoftwareToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub HtmlCodingToolOpensForm2()
         Using form As New Form1()
             form.HTMLCodingToolToolStripMenuItem.PerformClick()
