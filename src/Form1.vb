@@ -28,13 +28,13 @@ Class Form1
 
         End If
         Dim manifest As System.IO.StreamWriter
-        ' The True argument appends, so exporting the same app name again adds to the existing
-        ' files instead of replacing them.
-        manifest = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/manifest.json", True)
+        ' The False argument overwrites, so exporting the same app name again replaces the existing
+        ' files.
+        manifest = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/manifest.json", False)
         manifest.WriteLine("{")
-        manifest.WriteLine("""name"": """ & TextBox1.Text & """,")
-        manifest.WriteLine("""description"": """ & TextBox2.Text & """,")
-        manifest.WriteLine("""version"": """ & TextBox3.Text & """,")
+        manifest.WriteLine("""name"": """ & TextBox1.Text.Replace("\", "\\").Replace("""", "\""") & """,")
+        manifest.WriteLine("""description"": """ & TextBox2.Text.Replace("\", "\\").Replace("""", "\""") & """,")
+        manifest.WriteLine("""version"": """ & TextBox3.Text.Replace("\", "\\").Replace("""", "\""") & """,")
         manifest.WriteLine("""manifest_version"": 2,")
         manifest.WriteLine("""app"": {")
         manifest.WriteLine("""background"": {")
@@ -48,7 +48,7 @@ Class Form1
         ' so empty or any other value gets the sized window.
         If ComboBox1.Text = "True" Then
             Dim background As System.IO.StreamWriter
-            background = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/background.js", True)
+            background = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/background.js", False)
             background.WriteLine("chrome.app.runtime.onLaunched.addListener(function (launchdata) {")
             background.WriteLine("chrome.app.window.create(")
             background.WriteLine("'index.html',")
@@ -66,7 +66,7 @@ Class Form1
             background.Close()
         Else
             Dim background As System.IO.StreamWriter
-            background = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/background.js", True)
+            background = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/background.js", False)
             background.WriteLine("chrome.app.runtime.onLaunched.addListener(function() {")
             background.WriteLine("chrome.app.window.create('index.html', {")
             background.WriteLine("'outerBounds': {")
@@ -80,7 +80,7 @@ Class Form1
             background.Close()
         End If
         Dim index As System.IO.StreamWriter
-        index = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/index.html", True)
+        index = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/index.html", False)
         index.WriteLine(TextBox6.Text)
         index.Close()
     End Sub

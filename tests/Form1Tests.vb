@@ -95,6 +95,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ExportAppAgainReplacesTheFiles()
+        Export("True")
+        Using form = FilledForm("False")
+            form.TextBox2.Text = "Edited"
+            form.ExportAppToolStripMenuItem.PerformClick()
+        End Using
+        Assert.DoesNotContain("Keeps notes", File.ReadAllText("Exports/Notes/manifest.json"))
+        Assert.DoesNotContain("maximize", File.ReadAllText("Exports/Notes/background.js"))
+        Assert.Equal("<p>Hello</p>" & Environment.NewLine, File.ReadAllText("Exports/Notes/index.html"))
+    End Sub
+
+    <Fact>
     Public Sub ExitSoftwareClosesTheMainWindow()
         Dim form As New Form1()
         form.Show()
