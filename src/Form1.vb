@@ -32,9 +32,9 @@ Class Form1
         ' files.
         manifest = My.Computer.FileSystem.OpenTextFileWriter("Exports/" & TextBox1.Text & "/manifest.json", False)
         manifest.WriteLine("{")
-        manifest.WriteLine("""name"": """ & TextBox1.Text.Replace("\", "\\").Replace("""", "\""") & """,")
-        manifest.WriteLine("""description"": """ & TextBox2.Text.Replace("\", "\\").Replace("""", "\""") & """,")
-        manifest.WriteLine("""version"": """ & TextBox3.Text.Replace("\", "\\").Replace("""", "\""") & """,")
+        manifest.WriteLine("""name"": """ & JsonEscape(TextBox1.Text) & """,")
+        manifest.WriteLine("""description"": """ & JsonEscape(TextBox2.Text) & """,")
+        manifest.WriteLine("""version"": """ & JsonEscape(TextBox3.Text) & """,")
         manifest.WriteLine("""manifest_version"": 2,")
         manifest.WriteLine("""app"": {")
         manifest.WriteLine("""background"": {")
@@ -84,6 +84,11 @@ Class Form1
         index.WriteLine(TextBox6.Text)
         index.Close()
     End Sub
+
+    ' Escapes backslashes and double quotes so the text can stand inside a JSON string.
+    Private Shared Function JsonEscape(text As String) As String
+        Return text.Replace("\", "\\").Replace("""", "\""")
+    End Function
 
     Private Sub ExitSoftwareToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitSoftwareToolStripMenuItem.Click
         Me.Close()
